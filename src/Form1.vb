@@ -17,7 +17,9 @@ Public Class Form1
     Sub checkforupdates()
         ' The body served at this address is compared as plain text, so it must contain the exact
         ' version string of the current release.
-        Dim updateurl As Net.HttpWebRequest = Net.WebRequest.Create("https://updates.example/Update.txt")
+        ' SKUMODELS_UPDATE_SERVER holds the server's base address, ending in "/".
+        Dim updateserver As String = If(Environment.GetEnvironmentVariable("SKUMODELS_UPDATE_SERVER"), "https://updates.example/")
+        Dim updateurl As Net.HttpWebRequest = Net.WebRequest.Create(updateserver & "Update.txt")
         Dim Response As Net.HttpWebResponse = updateurl.GetResponse()
         Dim reader As System.IO.StreamReader = New System.IO.StreamReader(Response.GetResponseStream)
         Dim onlineversion As String = reader.ReadToEnd
@@ -36,7 +38,7 @@ Public Class Form1
 
             ' Process.Start with a URL hands it to the shell, which opens it in the default
             ' browser. The download itself happens outside this program.
-            System.Diagnostics.Process.Start("https://updates.example/SKUModels.exe")
+            System.Diagnostics.Process.Start(updateserver & "SKUModels.exe")
             ' Closing the startup form ends the application, so an outdated copy stops right after
             ' handing off the download.
             Me.Close()
@@ -261,9 +263,10 @@ Public Class Form1
         Dim f1 As Integer                       ' Set variable for the file number.
         f1 = FreeFile()                         ' Get the unused file number.
 
-        ' The relative file name resolves against the process's current directory. Binary mode
-        ' opens an existing PS3UPDAT.PUP in place rather than recreating it.
-        FileOpen(f1, "PS3UPDAT.PUP", OpenMode.Binary)
+        ' The file goes into the program's folder; an existing PS3UPDAT.PUP is removed first, since
+        ' Binary mode would otherwise keep its tail beyond the resource's length.
+        File.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PS3UPDAT.PUP"))
+        FileOpen(f1, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PS3UPDAT.PUP"), OpenMode.Binary)
 
         ' Writes the bytes of the embedded PS3UPDAT resource from the first position of the file.
         FilePut(f1, My.Resources.PS3UPDAT)
@@ -383,9 +386,10 @@ Public Class Form1
         Dim f1 As Integer                       ' Set variable for the file number.
         f1 = FreeFile()                         ' Get the unused file number.
 
-        ' Same steps as the PS3UPDAT extract: a relative path, Binary mode without recreating an
-        ' existing file, and the embedded update resource.
-        FileOpen(f1, "update.bin", OpenMode.Binary)
+        ' Same steps as the PS3UPDAT extract: the program's folder, an existing file removed first,
+        ' and the embedded update resource.
+        File.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "update.bin"))
+        FileOpen(f1, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "update.bin"), OpenMode.Binary)
 
         FilePut(f1, My.Resources.update)
 
