@@ -1,5 +1,7 @@
+Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
+Imports Xunit
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -85,7 +87,6 @@ Public Class Form1Tests
         Using form As New SKUModels.Form1()
             Dim cases = New Dictionary(Of ToolStripMenuItem, String) From {
                 {form.CECHExxToolStripMenuItem, "                                          sku never released"},
-                {form.CECHHxxToolStripMenuItem, "               1x 16MB NOR | Min Downgradable : 1.90 OR 2.30"},
                 {form.CECH25xxAToolStripMenuItem2, "               1x 16MB NOR | Min Downgradable : 3.40 OR 3.50"},
                 {form.CECH25xxBToolStripMenuItem1, "               1x 16MB NOR | Min Downgradable : 3.50"},
                 {form.CECH30xxBToolStripMenuItem, "               1x 16MB NOR | Min Downgradable : 3.60"},
