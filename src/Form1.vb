@@ -9,8 +9,11 @@ Public Class Form1
 
         ' The check runs synchronously inside Load, so the window does not appear until the
         ' request completes. GetResponse raises WebException on a connection failure or an error
-        ' status code.
-        Call checkforupdates()
+        ' status code; the window then opens without the check.
+        Try
+            Call checkforupdates()
+        Catch ex As Net.WebException
+        End Try
     End Sub
 
 
@@ -23,13 +26,15 @@ Public Class Form1
         Dim Response As Net.HttpWebResponse = updateurl.GetResponse()
         Dim reader As System.IO.StreamReader = New System.IO.StreamReader(Response.GetResponseStream)
         Dim onlineversion As String = reader.ReadToEnd
+        reader.Close()
+        Response.Close()
         Dim localversion As String = Application.ProductVersion
 
 
-        ' Any occurrence of the local ProductVersion anywhere in the downloaded body counts as
-        ' current. The remote file may therefore carry several accepted versions or extra text.
-        ' When it matches, nothing happens and the form opens normally.
-        If onlineversion.Contains(localversion) Then
+        ' Any occurrence of the local ProductVersion in the downloaded body, not part of a longer
+        ' version number, counts as current. The remote file may therefore carry several accepted
+        ' versions or extra text. When it matches, nothing happens and the form opens normally.
+        If System.Text.RegularExpressions.Regex.IsMatch(onlineversion, "(?<!\d\.?)" & System.Text.RegularExpressions.Regex.Escape(localversion) & "(?!\.?\d)") Then
 
 
         Else

@@ -71,14 +71,15 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub StartWithUnreachableServerRaisesWebException()
+    Public Sub StartWithUnreachableServerOpensTheWindowWithoutTheCheck()
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
         listener.Start()
         Dim closed = "http://" & listener.LocalEndpoint.ToString() & "/"
         listener.Stop()
         Environment.SetEnvironmentVariable("SKUMODELS_UPDATE_SERVER", closed)
         Using form As New SKUModels.Form1()
-            Assert.Throws(Of WebException)(AddressOf form.checkforupdates)
+            Assert.Empty(Messages(AddressOf form.Show))
+            Assert.True(form.Visible)
         End Using
     End Sub
 
