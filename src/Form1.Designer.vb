@@ -32,8 +32,8 @@ Partial Class Form1
         Me.CECHAxxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECHBxxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECHCxxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CECHDxxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECHExxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CECHExxToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECHFxxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECHGxxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECHHxxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -54,8 +54,8 @@ Partial Class Form1
         Me.CECH25xxAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECH25xxBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECH25xxAToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CECH25xxAToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECH25xxBToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CECH25xxAToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECH25xxBToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECH25xxAToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CECH25xxBToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
@@ -158,7 +158,7 @@ Partial Class Form1
         '
         'PS3FatAlphaSeriesToolStripMenuItem
         '
-        Me.PS3FatAlphaSeriesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CECHAxxToolStripMenuItem, Me.CECHBxxToolStripMenuItem, Me.CECHCxxToolStripMenuItem, Me.CECHExxToolStripMenuItem, Me.CECHExxToolStripMenuItem1, Me.CECHFxxToolStripMenuItem, Me.CECHGxxToolStripMenuItem, Me.CECHHxxToolStripMenuItem, Me.CECHIxxToolStripMenuItem, Me.CECHJxxToolStripMenuItem, Me.CECHKxxToolStripMenuItem, Me.CECHLxxToolStripMenuItem, Me.CECHMxxToolStripMenuItem, Me.CECHNxxToolStripMenuItem, Me.CECHOxxToolStripMenuItem, Me.CECHPxxToolStripMenuItem, Me.CECHQxxToolStripMenuItem})
+        Me.PS3FatAlphaSeriesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CECHAxxToolStripMenuItem, Me.CECHBxxToolStripMenuItem, Me.CECHCxxToolStripMenuItem, Me.CECHDxxToolStripMenuItem, Me.CECHExxToolStripMenuItem, Me.CECHFxxToolStripMenuItem, Me.CECHGxxToolStripMenuItem, Me.CECHHxxToolStripMenuItem, Me.CECHIxxToolStripMenuItem, Me.CECHJxxToolStripMenuItem, Me.CECHKxxToolStripMenuItem, Me.CECHLxxToolStripMenuItem, Me.CECHMxxToolStripMenuItem, Me.CECHNxxToolStripMenuItem, Me.CECHOxxToolStripMenuItem, Me.CECHPxxToolStripMenuItem, Me.CECHQxxToolStripMenuItem})
         Me.PS3FatAlphaSeriesToolStripMenuItem.Name = "PS3FatAlphaSeriesToolStripMenuItem"
         Me.PS3FatAlphaSeriesToolStripMenuItem.Size = New System.Drawing.Size(216, 22)
         Me.PS3FatAlphaSeriesToolStripMenuItem.Text = "PS3 Fat (Alpha series)"
@@ -184,20 +184,20 @@ Partial Class Form1
         Me.CECHCxxToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.CECHCxxToolStripMenuItem.Text = "CECHCxx ✓"
         '
+        'CECHDxxToolStripMenuItem
+        '
+        Me.CECHDxxToolStripMenuItem.BackColor = System.Drawing.Color.White
+        Me.CECHDxxToolStripMenuItem.ForeColor = System.Drawing.Color.Green
+        Me.CECHDxxToolStripMenuItem.Name = "CECHDxxToolStripMenuItem"
+        Me.CECHDxxToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.CECHDxxToolStripMenuItem.Text = "CECHDxx ✓"
+        '
         'CECHExxToolStripMenuItem
         '
-        Me.CECHExxToolStripMenuItem.BackColor = System.Drawing.Color.White
         Me.CECHExxToolStripMenuItem.ForeColor = System.Drawing.Color.Green
         Me.CECHExxToolStripMenuItem.Name = "CECHExxToolStripMenuItem"
         Me.CECHExxToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.CECHExxToolStripMenuItem.Text = "CECHDxx ✓"
-        '
-        'CECHExxToolStripMenuItem1
-        '
-        Me.CECHExxToolStripMenuItem1.ForeColor = System.Drawing.Color.Green
-        Me.CECHExxToolStripMenuItem1.Name = "CECHExxToolStripMenuItem1"
-        Me.CECHExxToolStripMenuItem1.Size = New System.Drawing.Size(152, 22)
-        Me.CECHExxToolStripMenuItem1.Text = "CECHExx ✓"
+        Me.CECHExxToolStripMenuItem.Text = "CECHExx ✓"
         '
         'CECHFxxToolStripMenuItem
         '
@@ -286,7 +286,7 @@ Partial Class Form1
         '
         'PS3Slim2000SeriesToolStripMenuItem
         '
-        Me.PS3Slim2000SeriesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CECH20xxAToolStripMenuItem, Me.CECH20xxBToolStripMenuItem, Me.CECH21xxAToolStripMenuItem, Me.CECH21xxBToolStripMenuItem, Me.CECH25xxAToolStripMenuItem, Me.CECH25xxBToolStripMenuItem, Me.CECH25xxAToolStripMenuItem1, Me.CECH25xxAToolStripMenuItem2, Me.CECH25xxBToolStripMenuItem1, Me.CECH25xxBToolStripMenuItem2, Me.CECH25xxAToolStripMenuItem3, Me.CECH25xxBToolStripMenuItem3, Me.CECH25xxAToolStripMenuItem4, Me.CECH25xxBToolStripMenuItem4, Me.CECH25xxAToolStripMenuItem5, Me.CECH25xxBToolStripMenuItem5})
+        Me.PS3Slim2000SeriesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CECH20xxAToolStripMenuItem, Me.CECH20xxBToolStripMenuItem, Me.CECH21xxAToolStripMenuItem, Me.CECH21xxBToolStripMenuItem, Me.CECH25xxAToolStripMenuItem, Me.CECH25xxBToolStripMenuItem, Me.CECH25xxAToolStripMenuItem1, Me.CECH25xxBToolStripMenuItem1, Me.CECH25xxAToolStripMenuItem2, Me.CECH25xxBToolStripMenuItem2, Me.CECH25xxAToolStripMenuItem3, Me.CECH25xxBToolStripMenuItem3, Me.CECH25xxAToolStripMenuItem4, Me.CECH25xxBToolStripMenuItem4, Me.CECH25xxAToolStripMenuItem5, Me.CECH25xxBToolStripMenuItem5})
         Me.PS3Slim2000SeriesToolStripMenuItem.Name = "PS3Slim2000SeriesToolStripMenuItem"
         Me.PS3Slim2000SeriesToolStripMenuItem.Size = New System.Drawing.Size(216, 22)
         Me.PS3Slim2000SeriesToolStripMenuItem.Text = "PS3 Slim (2000 series)"
@@ -340,19 +340,19 @@ Partial Class Form1
         Me.CECH25xxAToolStripMenuItem1.Size = New System.Drawing.Size(160, 22)
         Me.CECH25xxAToolStripMenuItem1.Text = "CECH-25xxA ✓"
         '
-        'CECH25xxAToolStripMenuItem2
-        '
-        Me.CECH25xxAToolStripMenuItem2.ForeColor = System.Drawing.Color.Green
-        Me.CECH25xxAToolStripMenuItem2.Name = "CECH25xxAToolStripMenuItem2"
-        Me.CECH25xxAToolStripMenuItem2.Size = New System.Drawing.Size(160, 22)
-        Me.CECH25xxAToolStripMenuItem2.Text = "CECH-25xxB ✓"
-        '
         'CECH25xxBToolStripMenuItem1
         '
         Me.CECH25xxBToolStripMenuItem1.ForeColor = System.Drawing.Color.Green
         Me.CECH25xxBToolStripMenuItem1.Name = "CECH25xxBToolStripMenuItem1"
         Me.CECH25xxBToolStripMenuItem1.Size = New System.Drawing.Size(160, 22)
-        Me.CECH25xxBToolStripMenuItem1.Text = "CECH-25xxA ✓"
+        Me.CECH25xxBToolStripMenuItem1.Text = "CECH-25xxB ✓"
+        '
+        'CECH25xxAToolStripMenuItem2
+        '
+        Me.CECH25xxAToolStripMenuItem2.ForeColor = System.Drawing.Color.Green
+        Me.CECH25xxAToolStripMenuItem2.Name = "CECH25xxAToolStripMenuItem2"
+        Me.CECH25xxAToolStripMenuItem2.Size = New System.Drawing.Size(160, 22)
+        Me.CECH25xxAToolStripMenuItem2.Text = "CECH-25xxA ✓"
         '
         'CECH25xxBToolStripMenuItem2
         '
@@ -710,8 +710,8 @@ Partial Class Form1
     Friend WithEvents CECHAxxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECHBxxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECHCxxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CECHDxxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECHExxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CECHExxToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECHFxxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECHGxxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECHHxxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -731,8 +731,8 @@ Partial Class Form1
     Friend WithEvents CECH25xxAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECH25xxBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECH25xxAToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CECH25xxAToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECH25xxBToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CECH25xxAToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECH25xxBToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECH25xxAToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CECH25xxBToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem

@@ -58,11 +58,7 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' The item named CECHExxToolStripMenuItem is labelled CECHDxx in the menu. The one labelled
-    ''' CECHExx is CECHExxToolStripMenuItem1, handled further down.
-    ''' </summary>
-    Private Sub CECHExxToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CECHExxToolStripMenuItem.Click
+    Private Sub CECHDxxToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CECHDxxToolStripMenuItem.Click
         TextBox1.Text = "                                          sku never released"
     End Sub
 
@@ -81,10 +77,7 @@ Public Class Form1
         TextBox1.Text = "                     2x 128MB NAND | Min Downgradable : 1.00"
     End Sub
 
-    ''' <summary>
-    ''' Handles the item labelled CECHExx; its sibling without the suffix is the CECHDxx entry.
-    ''' </summary>
-    Private Sub CECHExxToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CECHExxToolStripMenuItem1.Click
+    Private Sub CECHExxToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CECHExxToolStripMenuItem.Click
         TextBox1.Text = "                     2x 128MB NAND | Min Downgradable : 1.00"
     End Sub
 
@@ -164,19 +157,11 @@ Public Class Form1
         TextBox1.Text = "               1x 16MB NOR | Min Downgradable : 3.40 OR 3.50"
     End Sub
 
-    ''' <summary>
-    ''' This item is named 25xxA but labelled CECH-25xxB. Edit by label, since the label is what the
-    ''' user picked.
-    ''' </summary>
-    Private Sub CECH25xxAToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CECH25xxAToolStripMenuItem2.Click
+    Private Sub CECH25xxBToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CECH25xxBToolStripMenuItem1.Click
         TextBox1.Text = "               1x 16MB NOR | Min Downgradable : 3.40 OR 3.50"
     End Sub
 
-    ''' <summary>
-    ''' This item is named 25xxB but labelled CECH-25xxA. Together with the next handler it forms
-    ''' the pair that shows 3.50.
-    ''' </summary>
-    Private Sub CECH25xxBToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CECH25xxBToolStripMenuItem1.Click
+    Private Sub CECH25xxAToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CECH25xxAToolStripMenuItem2.Click
         TextBox1.Text = "               1x 16MB NOR | Min Downgradable : 3.50"
     End Sub
 

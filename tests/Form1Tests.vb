@@ -87,9 +87,9 @@ Public Class Form1Tests
     Public Sub ModelItemsShowTheirFlashAndFirmware()
         Using form As New SKUModels.Form1()
             Dim cases = New Dictionary(Of ToolStripMenuItem, String) From {
-                {form.CECHExxToolStripMenuItem, "                                          sku never released"},
-                {form.CECH25xxAToolStripMenuItem2, "               1x 16MB NOR | Min Downgradable : 3.40 OR 3.50"},
-                {form.CECH25xxBToolStripMenuItem1, "               1x 16MB NOR | Min Downgradable : 3.50"},
+                {form.CECHDxxToolStripMenuItem, "                                          sku never released"},
+                {form.CECH25xxBToolStripMenuItem1, "               1x 16MB NOR | Min Downgradable : 3.40 OR 3.50"},
+                {form.CECH25xxAToolStripMenuItem2, "               1x 16MB NOR | Min Downgradable : 3.50"},
                 {form.CECH30xxBToolStripMenuItem, "               1x 16MB NOR | Min Downgradable : 3.60"},
                 {form.CECH40xxAToolStripMenuItem, "               16GB EMMC NOR | Min Downgradable : 4.25"}}
             For Each pair In cases
